@@ -85,7 +85,7 @@ Public Class EmailNotifications
                                                             strBody.Append(strSignature.ToString)
                                                             strBody.Append(vbCrLf)
                                                         End If
-                                                        Dim sendmail As New Zalrano.Lea.Controls.UIClasses.Communications.SMTPClient.SMTP()
+                                                        Dim sendmail As New Symphony.Interlude.Service.Communications.SMTPClient.SMTP()
                                                         Dim bMessage As Boolean = False
                                                         If strResponse.Trim.Length > 0 Then
                                                             bMessage = sendmail.Mail(strResponse, drReset.Email, strFrom, strSubject, strBody.ToString)

@@ -3,7 +3,7 @@ Imports System.Net.Security
 Imports System.Security.Cryptography.X509Certificates
 Imports Symphony.Interlude.Service.Common
 Imports Symphony.Interlude.Service.SymphonyWS
-Imports Williams.Lea.Controls.UIClasses.Communications
+Imports Symphony.Interlude.Service.Communications
 
 Public Class HeartBeatScanner
 	Inherits BaseInterface

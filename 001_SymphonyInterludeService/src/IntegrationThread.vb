@@ -735,7 +735,7 @@ Public Class IntegrationThread
 
         Dim emaillist As Array = Nothing
         Dim emailaddress As NotificationItem = Nothing
-        Dim mymail As Zalrano.Lea.Controls.UIClasses.Communications.SMTPClient.SMTP
+        Dim mymail As Symphony.Interlude.Service.Communications.SMTPClient.SMTP
         Dim mssgbuilder As New System.Text.StringBuilder
 
         mssgbuilder.AppendFormat("The following is an automatic notification ")
@@ -752,7 +752,7 @@ Public Class IntegrationThread
         emaillist = IntWS.GetNotifactionEmails(mvarSAK, mvarSite, "BIGHAND")
 
         For Each emailaddress In emaillist
-            mymail = New Zalrano.Lea.Controls.UIClasses.Communications.SMTPClient.SMTP
+            mymail = New Symphony.Interlude.Service.Communications.SMTPClient.SMTP
             mymail.Mail(mvarMailServer, emailaddress.EMAIL.ToString.Trim, mvarMailFrom, mvarMailSubject, mssgbuilder.ToString.Trim)
             mymail.Dispose()
         Next
