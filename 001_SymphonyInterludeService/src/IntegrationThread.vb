@@ -11,8 +11,8 @@ Imports System.Threading
 Imports System.Web.Services.Protocols
 Imports System.Xml
 Imports Symphony.Interlude.Service.Common
-Imports Symphony.Interlude.Service.SymphonyIS
-Imports Symphony.Interlude.Service.SymphonyIS.GCS
+Imports Symphony.Interlude.Controller.SymphonyIS
+Imports Symphony.Interlude.Controller.SymphonyIS.GCS
 Imports Symphony.Interlude.Service.SymphonyIS.Phoenix
 Imports System.Net.Mail
 Imports Zalrano.Lea.Controls
