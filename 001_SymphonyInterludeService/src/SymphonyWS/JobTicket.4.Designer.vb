@@ -558,18 +558,6 @@ Partial Public Class JobTicket
             End Get
         End Property
         
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event JOB_TICKET_TASKSRowChanging As JOB_TICKET_TASKSRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event JOB_TICKET_TASKSRowChanged As JOB_TICKET_TASKSRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event JOB_TICKET_TASKSRowDeleting As JOB_TICKET_TASKSRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Event JOB_TICKET_TASKSRowDeleted As JOB_TICKET_TASKSRowChangeEventHandler
-        
     End Class
     
 End Class

@@ -5,10 +5,6 @@ Imports System
 
 Namespace SymphonyWS
     
-    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.17929"),  _
-     System.Diagnostics.DebuggerStepThroughAttribute(),  _
-     System.ComponentModel.DesignerCategoryAttribute("code"),  _
-     System.Web.Services.WebServiceBindingAttribute(Name:="SymphonyWebServiceSoap", [Namespace]:="http://tempuri.org/MidaRix/SymphonyWebService")>  _
     Partial Public Class SymphonyWebService
         Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
         
