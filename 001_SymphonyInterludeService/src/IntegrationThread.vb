@@ -187,7 +187,7 @@ Public Class IntegrationThread
         'WebService Declaration
         Dim IntWS As New SymphonyIS.SymphonyIntegrationService
         mvarHostURL = mvarHostURL & IIf(mvarHostURL.EndsWith("/"), "", "/")
-        IntWS.Url = mvarHostURL.Trim & "SymphonyIntegrationService.asmx"
+        IntWS.Url = mvarHostURL.Trim & "Web Services/SymphonyIntegrationService.asmx"
 
         Dim currtrans As SymphonyIS.TransactionItem = Nothing
 
@@ -308,7 +308,7 @@ Public Class IntegrationThread
         Dim tmpcount As Long = 0
 
         Dim IntWS As New SymphonyIS.SymphonyIntegrationService
-        IntWS.Url = mvarHostURL.Trim & "SymphonyIntegrationService.asmx"
+        IntWS.Url = mvarHostURL.Trim & "Web Services/SymphonyIntegrationService.asmx"
 
         Dim sizeforeachrequest As Long = IntWS.GetMaxRequestLength(mvarSAK)
         Dim sizeoffile As Long = IntWS.GetFileSize(mvarSAK, AttachedFile)

@@ -29,14 +29,14 @@ Partial Class FormFAAddEdit
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.numScanRate = New System.Windows.Forms.NumericUpDown
         Me.numRetain = New System.Windows.Forms.NumericUpDown
-        Me.DirtyChecker1 = New Williams.Lea.Controls.DirtyChecker(Me.components)
+        Me.DirtyChecker1 = New Zalrano.Lea.Controls.DirtyChecker(Me.components)
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.CheckBoxSub = New System.Windows.Forms.CheckBox
         Me.Label1 = New System.Windows.Forms.Label
-        Me.ExplorerTree1 = New Williams.Lea.Controls.UIControls.ExplorerTree
+        Me.ExplorerTree1 = New Zalrano.Lea.Controls.UIControls.ExplorerTree
         Me.Label11 = New System.Windows.Forms.Label
-        Me.DirtyChecker2 = New Williams.Lea.Controls.DirtyChecker(Me.components)
+        Me.DirtyChecker2 = New Zalrano.Lea.Controls.DirtyChecker(Me.components)
         CType(Me.numScanRate, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.numRetain, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox3.SuspendLayout()
@@ -161,7 +161,7 @@ Partial Class FormFAAddEdit
         Me.ExplorerTree1.Name = "ExplorerTree1"
         Me.ExplorerTree1.ShowHiddenFolders = True
         Me.ExplorerTree1.Size = New System.Drawing.Size(330, 163)
-        Me.ExplorerTree1.StartUpDirectory = Williams.Lea.Controls.UIControls.ExplorerTree.StartDir.MyComputer
+        Me.ExplorerTree1.StartUpDirectory = Zalrano.Lea.Controls.UIControls.ExplorerTree.StartDir.MyComputer
         Me.ExplorerTree1.TabIndex = 0
         '
         'Label11
@@ -203,14 +203,14 @@ Partial Class FormFAAddEdit
 
     End Sub
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Friend WithEvents DirtyChecker1 As Williams.Lea.Controls.DirtyChecker
+    Friend WithEvents DirtyChecker1 As Zalrano.Lea.Controls.DirtyChecker
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents numScanRate As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents ExplorerTree1 As Williams.Lea.Controls.UIControls.ExplorerTree
+    Friend WithEvents ExplorerTree1 As Zalrano.Lea.Controls.UIControls.ExplorerTree
     Friend WithEvents CheckBoxSub As System.Windows.Forms.CheckBox
     Friend WithEvents numRetain As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents DirtyChecker2 As Williams.Lea.Controls.DirtyChecker
+    Friend WithEvents DirtyChecker2 As Zalrano.Lea.Controls.DirtyChecker
 End Class

@@ -1,5 +1,5 @@
-Imports Williams.Lea.Controls.UIClasses
-Imports Williams.Lea.Controls
+Imports Zalrano.Lea.Controls.UIClasses
+Imports Zalrano.Lea.Controls
 
 Public Class FormFAAddEdit
     Private Loading As Boolean = True

@@ -62,8 +62,8 @@ Partial Class FormSISAddEdit
         Me.Label4 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
         Me.LabelOID = New System.Windows.Forms.Label
-        Me.DirtyChecker1 = New Williams.Lea.Controls.DirtyChecker(Me.components)
-        Me.DirtyChecker2 = New Williams.Lea.Controls.DirtyChecker(Me.components)
+        Me.DirtyChecker1 = New Zalrano.Lea.Controls.DirtyChecker(Me.components)
+        Me.DirtyChecker2 = New Zalrano.Lea.Controls.DirtyChecker(Me.components)
         Me.DsSettings = New Symphony.Interlude.Controller.dsSettings
         Me.GroupBoxSIS.SuspendLayout()
         Me.GroupBoxInputPath.SuspendLayout()
@@ -560,7 +560,7 @@ Partial Class FormSISAddEdit
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
-    Friend WithEvents DirtyChecker1 As Williams.Lea.Controls.DirtyChecker
+    Friend WithEvents DirtyChecker1 As Zalrano.Lea.Controls.DirtyChecker
     Friend WithEvents GroupBoxSIS As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBoxInputPath As System.Windows.Forms.GroupBox
     Friend WithEvents cbJobType As System.Windows.Forms.ComboBox
@@ -581,7 +581,7 @@ Partial Class FormSISAddEdit
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents IntegrationFieldMappingBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents DsSettings As Symphony.Interlude.Controller.dsSettings
-    Friend WithEvents DirtyChecker2 As Williams.Lea.Controls.DirtyChecker
+    Friend WithEvents DirtyChecker2 As Zalrano.Lea.Controls.DirtyChecker
     Friend WithEvents GroupBoxFieldMapping As System.Windows.Forms.GroupBox
     Friend WithEvents dgvSIS As System.Windows.Forms.DataGridView
     Friend WithEvents Field As System.Windows.Forms.DataGridViewTextBoxColumn

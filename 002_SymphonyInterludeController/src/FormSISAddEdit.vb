@@ -6,7 +6,7 @@ Imports System.Security
 Imports System.Data.SqlClient
 Imports vb = Microsoft.VisualBasic
 Imports Microsoft.VisualBasic.Strings
-Imports Williams.Lea.Controls.UIClasses
+Imports Zalrano.Lea.Controls.UIClasses
 Imports System.Security.Cryptography.X509Certificates
 
 
@@ -23,7 +23,7 @@ Public Class FormSISAddEdit
         Edit = 1
     End Enum
     Private mvarmode As EnumModes
-    Private str As New Williams.Lea.Controls.UIClasses.StringFunctions
+    Private str As New Zalrano.Lea.Controls.UIClasses.StringFunctions
 
     Public Property Row() As Data.DataRow
         Get

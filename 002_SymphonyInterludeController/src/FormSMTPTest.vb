@@ -59,12 +59,12 @@ Public Class FormSMTPTest
 
 		End Try
 	End Sub
-	Private Sub SMTP_ResponseReceived(ByVal sender As Object, ByVal e As Williams.Lea.Controls.UIClasses.Communications.SMTPClient.SMTPArgument)
+	Private Sub SMTP_ResponseReceived(ByVal sender As Object, ByVal e As Symphony.Interlude.Service.Communications.SMTPClient.SMTPArgument)
         SetSTMPResponseReceived(e.Message)
 	End Sub
 
 	Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim objClient As New Williams.Lea.Controls.UIClasses.Communications.SMTPClient.SMTP
+        Dim objClient As New Symphony.Interlude.Service.Communications.SMTPClient.SMTP
 		Dim fStatus As Boolean
 
 		' Stopping the timer first makes this handler run once, one interval after load, so the
