@@ -263,7 +263,7 @@ Public Class UniInterfaceService
 						Case "BIGHAND"
 							Rows5 = New dsSettings.IntegrationFieldMappingDataTable
 							ServerSettings.IntegrationFieldMapping.DefaultView.RowFilter = String.Format("SISID  ='{0}'", Row4.SISID)
-							For Each Row5 In ServerSettings.IntegrationFieldMapping
+							For Each Row5 In ServerSettings.IntegrationFieldMapping.Select(ServerSettings.IntegrationFieldMapping.DefaultView.RowFilter)
 								Row6 = Rows5.NewRow
 								Row6.SISID = Row5.SISID
 								Row6.Field = Row5.Field
