@@ -1,0 +1,58 @@
+''' <summary>
+''' A real SMTP server from Debian's packages (python3-aiosmtpd) on 127.0.0.1:25, the SMTP client's
+''' fixed port, keeping each message it takes in a maildir.
+''' </summary>
+Public Class SmtpServer
+    Implements IDisposable
+
+    Public ReadOnly Maildir As String = Path.Combine(Path.GetTempPath(), "interlude-mail-" & Guid.NewGuid.ToString("N"))
+    Private ReadOnly proc As Process
+
+    Public Sub New()
+        Dim psi As New ProcessStartInfo("python3", String.Format("-m aiosmtpd -n -l 127.0.0.1:25 -c aiosmtpd.handlers.Mailbox ""{0}""", Maildir))
+        psi.UseShellExecute = False
+        proc = Process.Start(psi)
+        ServiceHost.WaitUntil(Function() Listening(), "the SMTP server to listen on 127.0.0.1:25", 20)
+    End Sub
+
+    Private Shared Function Listening() As Boolean
+        Try
+            Using c As New TcpClient("127.0.0.1", 25)
+                Return True
+            End Using
+        Catch ex As SocketException
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>Every message taken so far, as raw text.</summary>
+    Public Function Messages() As List(Of String)
+        Dim list As New List(Of String)
+        Dim folder As String = Path.Combine(Maildir, "new")
+        If Directory.Exists(folder) Then
+            For Each f As String In Directory.GetFiles(folder)
+                list.Add(File.ReadAllText(f))
+            Next
+        End If
+        Return list
+    End Function
+
+    ''' <summary>Waits for a message containing the text and returns it.</summary>
+    Public Function WaitFor(text As String, Optional seconds As Integer = 60) As String
+        Dim found As String = Nothing
+        ServiceHost.WaitUntil(Function()
+                                  found = Messages.FirstOrDefault(Function(m) m.Contains(text))
+                                  Return found IsNot Nothing
+                              End Function, "a mail containing '" & text & "'", seconds)
+        Return found
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not proc.HasExited Then proc.Kill()
+        proc.WaitForExit()
+        Try
+            Directory.Delete(Maildir, True)
+        Catch ex As Exception
+        End Try
+    End Sub
+End Class
