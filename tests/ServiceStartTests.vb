@@ -47,4 +47,30 @@ Public Class ServiceStartTests
         End Using
     End Sub
 
+    <Test>
+    Public Sub StopRunsOnStopWhichEndsTheNotificationScanner()
+        Using symphony As New StandIn, svc As New ServiceHost
+            symphony.Start()
+            svc.Settings.EmailNotifications.AddEmailNotificationsRow(600, symphony.Url, StandIn.SAK, "MAIN")
+            svc.Start()
+            svc.WaitFor("NOTIFICATION SCANNER WAITING FOR NEXT SCAN")
+            svc.Stop()
+            svc.WaitFor("NOTIFICATION SCANNER STOPPED", 5)
+            Assert.IsTrue(svc.HasExited)
+        End Using
+    End Sub
+
+    ''' <summary>Job 10: a worker's error reaches the event log as an error entry and the UDP listener.</summary>
+    <Test>
+    Public Sub WorkerErrorsReachTheEventLogAndTheListener()
+        ' Nothing listens on the stand-in's port until it is started, so the call fails.
+        Using closed As New StandIn, svc As New ServiceHost
+            svc.Settings.Archives.AddArchivesRow(60, closed.Url, StandIn.SAK)
+            svc.Start()
+            svc.WaitFor("ARCHIVE JOB SYSTEM.NET.WEBEXCEPTION")
+            ServiceHost.WaitUntil(Function() svc.EventLog.Contains("ARCHIVE JOB SYSTEM.NET.WEBEXCEPTION"), "the error in the event log", 10)
+            StringAssert.Contains("EntryType: 1", svc.EventLog, "logged as an error entry")
+        End Using
+    End Sub
+
 End Class
