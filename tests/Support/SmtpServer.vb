@@ -9,7 +9,7 @@ Public Class SmtpServer
     Private ReadOnly proc As Process
 
     Public Sub New()
-        Dim psi As New ProcessStartInfo("python3", String.Format("-m aiosmtpd -n -l 127.0.0.1:25 -c aiosmtpd.handlers.Mailbox ""{0}""", Maildir))
+        Dim psi As New ProcessStartInfo("/usr/bin/python3", String.Format("-m aiosmtpd -n -l 127.0.0.1:25 -c aiosmtpd.handlers.Mailbox ""{0}""", Maildir))
         psi.UseShellExecute = False
         proc = Process.Start(psi)
         ServiceHost.WaitUntil(Function() Listening(), "the SMTP server to listen on 127.0.0.1:25", 20)

@@ -443,12 +443,14 @@ Namespace Communications.SMTPClient
                     End Select
 
                 ' Reached with the reply to the message. Only 250 counts as delivered, and
-                ' EndSession sends QUIT in both cases.
+                ' EndSession sends QUIT in both cases; the 221 that answers that QUIT arrives
+                ' here too and leaves the outcome as it is.
                 Case MailCommands.mcQUIT
                     RaiseEvent ResponseReceived(Me, New SMTPArgument(String.Format("{0} CSMTP::DoMail() QUIT {1} {2}", Now.ToString, mvarmailState, mvariLastCMD)))
                     Select Case mvariLastCMD
                         Case SMTPReplyCodes.mrActionOkay
                             EndSession(True)
+                        Case SMTPReplyCodes.mrServiceClosing
                         Case Else
                             EndSession(False)
                     End Select
@@ -641,7 +643,8 @@ Namespace Communications.SMTPClient
                             'Start our timer
                             dbStartTime = Now
                             ' Polls every 10 ms until the state machine or a send failure sets
-                            ' mvarbExit. DoEvents keeps the calling form responsive meanwhile.
+                            ' mvarbExit. DoEvents keeps a calling form responsive meanwhile
+                            ' (only on a thread with a message loop; a service has none).
                             ' DoMail resets dbStartTime at every step, so the thirty seconds apply
                             ' to each reply, not to the whole message. Example: five replies
                             ' taking 20 seconds each finish without a timeout.
@@ -653,7 +656,7 @@ Namespace Communications.SMTPClient
                                     RaiseEvent ResponseReceived(Me, New SMTPArgument("CSMTP::Mail() Timed Out"))
                                     mvarbExit = True
                                 End If
-                                Application.DoEvents()
+                                If Application.MessageLoop Then Application.DoEvents()
                                 System.Threading.Thread.Sleep(10)
                             Loop
 
@@ -694,7 +697,7 @@ Namespace Communications.SMTPClient
                             RaiseEvent ResponseReceived(Me, New SMTPArgument("CSMTP::Mail() Timed Out"))
                             mvarbExit = True
                         End If
-                        Application.DoEvents()
+                        If Application.MessageLoop Then Application.DoEvents()
                         System.Threading.Thread.Sleep(10)
                     Loop
 
@@ -814,7 +817,7 @@ Namespace Communications.SMTPClient
                                     RaiseEvent ResponseReceived(Me, New SMTPArgument("CSMTP::Mail() Timed Out"))
                                     mvarbExit = True
                                 End If
-                                Application.DoEvents()
+                                If Application.MessageLoop Then Application.DoEvents()
                                 System.Threading.Thread.Sleep(10)
                             Loop
 
@@ -853,7 +856,7 @@ Namespace Communications.SMTPClient
                             RaiseEvent ResponseReceived(Me, New SMTPArgument("CSMTP::Mail() Timed Out"))
                             mvarbExit = True
                         End If
-                        Application.DoEvents()
+                        If Application.MessageLoop Then Application.DoEvents()
                         System.Threading.Thread.Sleep(10)
                     Loop
 
