@@ -104,6 +104,8 @@ Public Class FormSMTPTest
 			LabelStatus.Text = "Failed to send messege"
 		End If
 		LabelStatus.Refresh()
+		' Under Mono, Refresh alone doesn't reach the screen before the pause.
+		Application.DoEvents()
 		Threading.Thread.Sleep(2000)
 
 		RemoveHandler objClient.ResponseReceived, AddressOf SMTP_ResponseReceived

@@ -326,7 +326,7 @@ Partial Class FormSettings
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "FormSettings"
-        Me.ShowInTaskbar = False
+        Me.ShowInTaskbar = True
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Settings"
         CType(Me.DataGridEmails, System.ComponentModel.ISupportInitialize).EndInit()

@@ -334,8 +334,8 @@ Public Class FormSettings
     DataGridArchiving.DataSource = dsSettings.Archives
     SetupGrid(DataGridArchiving, dsSettings.Archives)
 
-    ' The designer sets ShowInTaskbar to False, and it is switched on here once the settings are
-    ' loaded.
+    ' The designer already sets ShowInTaskbar to True: switching it here would recreate the window
+    ' handle, and under Mono the old window then sends mouse moves to the closed form.
     Me.ShowInTaskbar = True
 
   End Sub
