@@ -60,7 +60,9 @@ Public Module SymphonyData
     Public Sub SaveChanges()
         If Not Data.HasChanges() Then Exit Sub
         Data.AcceptChanges()
-        Data.WriteXml(dataFile, XmlWriteMode.IgnoreSchema)
+        ' Written beside it and renamed over it, so a reader never sees a half-written file.
+        Data.WriteXml(dataFile & ".new", XmlWriteMode.IgnoreSchema)
+        File.Replace(dataFile & ".new", dataFile, Nothing)
     End Sub
 
     Public Sub RejectChanges()
