@@ -145,7 +145,9 @@ Public Class ControllerTrayTests
             Assert.IsFalse(ctl.Controller.HasExited)
 
             ' About reads the service's version beside it (shown only as a balloon, not here).
-            Assert.AreEqual("Symphony Interlude Service", FileVersionInfo.GetVersionInfo(Path.Combine(svc.Folder, "Symphony.Interlude.Service.exe")).ProductName)
+            Dim info As FileVersionInfo = FileVersionInfo.GetVersionInfo(Path.Combine(svc.Folder, "Symphony.Interlude.Service.exe"))
+            Assert.AreEqual("Symphony Interlude Service", info.ProductName)
+            Assert.AreEqual(info.FileVersion, info.ProductVersion, "the version the project sets, nothing appended")
             ctl.Menu("About")
             Thread.Sleep(2000)
             Assert.IsFalse(ctl.Controller.HasExited)

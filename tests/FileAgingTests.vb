@@ -1,4 +1,5 @@
-''' <summary>Job 5: file aging deletes files and emptied sub-folders older than Retain days.</summary>
+''' <summary>Job 5: file aging deletes files older than Retain days, and in sub-folders, with emptied
+''' sub-folders, only when Include Subfolders is checked.</summary>
 <TestFixture>
 Public Class FileAgingTests
 
@@ -16,13 +17,30 @@ Public Class FileAgingTests
             ' old sub-folder is empty already, since deleting a file in it would make it new again.
             File.SetLastWriteTime(oldFile, Now.AddDays(-40))
             Directory.SetLastWriteTime(oldSub, Now.AddDays(-40))
+            ' Unchecked: only the folder's own files; a sub-folder's old file and an old empty one stay.
+            Dim flat As String = Path.Combine(svc.Folder, "flat")
+            Dim flatOld As String = Path.Combine(flat, "old.txt")
+            Dim subOld As String = Path.Combine(flat, "sub", "old.txt")
+            Dim flatEmpty As String = Path.Combine(flat, "emptyold")
+            Directory.CreateDirectory(Path.GetDirectoryName(subOld))
+            Directory.CreateDirectory(flatEmpty)
+            File.WriteAllText(flatOld, "old")
+            File.WriteAllText(subOld, "old")
+            File.SetLastWriteTime(flatOld, Now.AddDays(-40))
+            File.SetLastWriteTime(subOld, Now.AddDays(-40))
+            Directory.SetLastWriteTime(flatEmpty, Now.AddDays(-40))
             svc.Settings.FileAging.AddFileAgingRow(root, 1, True, 30)
+            svc.Settings.FileAging.AddFileAgingRow(flat, 1, False, 30)
             svc.Start()
             svc.WaitFor("DELETED FILE " & oldFile)
             svc.WaitFor("DELETED FOLDER " & oldSub)
             Assert.IsFalse(File.Exists(oldFile))
             Assert.IsFalse(Directory.Exists(oldSub))
             Assert.IsTrue(File.Exists(newFile))
+            ' Sub-folders are scanned before the folder's own files, so they would be gone by now.
+            svc.WaitFor("DELETED FILE " & flatOld)
+            Assert.IsTrue(File.Exists(subOld))
+            Assert.IsTrue(Directory.Exists(flatEmpty))
         End Using
     End Sub
 

@@ -105,7 +105,7 @@ Public Class FileAging
         Dim strFolders() As String
         Try
             strFolders = IO.Directory.GetDirectories(path)
-            If strFolders.Length > 0 Then
+            If mvarIncludeSub AndAlso strFolders.Length > 0 Then
                 For Each fld As String In strFolders
                     CheckFileAge(fld)
                 Next

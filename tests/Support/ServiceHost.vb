@@ -21,6 +21,9 @@ Public Class ServiceHost
         For Each f As String In Directory.GetFiles(ProgramFolder)
             If f.EndsWith(".exe") OrElse f.EndsWith(".dll") OrElse f.EndsWith(".config") Then File.Copy(f, Path.Combine(Folder, Path.GetFileName(f)))
         Next
+        ' The installer's part: the service's event source is registered before it starts, so two
+        ' jobs' first entries don't race to create it (Mono refuses the second).
+        Directory.CreateDirectory(Path.Combine(EventLogFolder, "Application", "Symphony Interlude Service"))
     End Sub
 
     Public ReadOnly Property EventLogFolder As String
