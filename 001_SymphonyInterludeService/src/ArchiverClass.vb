@@ -130,6 +130,8 @@ Public Class ArchiverClass
 
                 Catch ex As System.Data.SqlClient.SqlException
                     RaiseOnError("ARCHIVE JOB", ex.ToString)
+                Catch ex As Exception When Not TypeOf ex Is Threading.ThreadAbortException
+                    RaiseOnError("ARCHIVE JOB", ex.ToString)
                 End Try
 
                 Dim dtStart As DateTime = Now
