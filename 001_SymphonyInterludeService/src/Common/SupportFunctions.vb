@@ -241,8 +241,23 @@ Public Class SupportFunctions
         Dim bmp As Bitmap
         ' The named resource must exist, because GetResourceStream returns Nothing when no name
         ' matches.
-        bmp = CType(Bitmap.FromStream(GetResourceStream(ico)), Bitmap)
-        Return System.Drawing.Icon.FromHandle(bmp.GetHicon)
+        Using s As Stream = GetResourceStream(ico)
+            bmp = CType(Bitmap.FromStream(s), Bitmap)
+            Using bmp
+                Dim hIcon As IntPtr = bmp.GetHicon
+                Try
+                    Using tmp As Drawing.Icon = System.Drawing.Icon.FromHandle(hIcon)
+                        Return CType(tmp.Clone, Drawing.Icon)
+                    End Using
+                Finally
+                    DestroyIcon(hIcon)
+                End Try
+            End Using
+        End Using
+    End Function
+
+    <System.Runtime.InteropServices.DllImport("user32.dll")>
+    Private Shared Function DestroyIcon(ByVal hIcon As IntPtr) As Boolean
     End Function
 #End Region
 End Class
