@@ -57,9 +57,9 @@ Public Class DataFeedWatcher
                     FileWatcher.EnableRaisingEvents = True
                     ' Changed events fire for writes and also for access-time updates.
                     FileWatcher.NotifyFilter = NotifyFilters.LastWrite Or NotifyFilters.LastAccess
-                    ' Blocks with no timeout until a change is seen in the folder.
-                    FileWatcher.WaitForChanged(WatcherChangeTypes.Changed)
-                    If FileThread Is Nothing Then
+                    ' Waits briefly for a change so a cleared IsRunning is still seen.
+                    FileWatcher.WaitForChanged(WatcherChangeTypes.Changed, 55)
+                    If FileThread Is Nothing OrElse Not FileThread.IsAlive Then
                         ' Spaces in the service name become underscores; service "Time Sync"
                         ' at site "01" gives "Time_Sync_DATAFEED_FILE_SCANNER01".
                         Dim name As String = mvarServiceName.Replace(" ", "_") & "_DATAFEED_FILE_SCANNER" & mvarSite
@@ -213,12 +213,12 @@ Public Class DataFeedWatcher
                     Dim bExists As Boolean = False
                     If fileQueue.Count > 0 Then
                         For Each fe As FileSystemEventArgs In fileQueue
-                            If fe.FullPath <> e.FullPath Then
+                            If fe.FullPath = e.FullPath Then
                                 bExists = True
                                 Exit For
                             End If
                         Next
-                        fileQueue.Enqueue(e)
+                        If Not bExists Then fileQueue.Enqueue(e)
                     Else
                         fileQueue.Enqueue(e)
                     End If
