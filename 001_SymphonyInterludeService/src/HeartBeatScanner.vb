@@ -61,12 +61,15 @@ Public Class HeartBeatScanner
 			For Each toEmail As String In mvarToEmails
 				If toEmail.Trim.Length > 0 Then
 					Dim smtp As New SMTPClient.SMTP
-					If mvarMailServer.Trim.Length > 0 Then
-						smtp.Mail(mvarMailServer, toEmail, mvarMailFrom, mvarMailSubject, msg)
-					Else
-						smtp.Mail(toEmail, mvarMailFrom, mvarMailSubject, msg)
-					End If
-					smtp.Dispose()
+					Try
+						If mvarMailServer.Trim.Length > 0 Then
+							smtp.Mail(mvarMailServer, toEmail, mvarMailFrom, mvarMailSubject, msg)
+						Else
+							smtp.Mail(toEmail, mvarMailFrom, mvarMailSubject, msg)
+						End If
+					Finally
+						smtp.Dispose()
+					End Try
 				End If
 			Next
 		End If
@@ -125,7 +128,11 @@ Public Class HeartBeatScanner
 		End Try
 		If heartbeatErrored Then
 			FailureCount += 1
-			SendEmail(heartbeatError & "")
+			Try
+				SendEmail(heartbeatError & "")
+			Catch ex As Exception
+				RaiseOnError("Heartbeat Scanner", ex.Message)
+			End Try
 			UpdateStatus("Heartbeat Scanner", String.Format("{0} ({1})", heartbeatError, mvarHostURL))
 		Else
 			FailureCount = 0
