@@ -63,7 +63,10 @@
             Dim rkServiceLocation As Microsoft.Win32.RegistryKey = _
             rkServices.OpenSubKey(ServiceInstallerUIS.ServiceName, True)
             rkServiceLocation.SetValue("Description", "The Symphony Interlude Service communicates with other job tracking systems to allow Symphony to act as the central frontend for the site.")
-            rkServiceLocation.CreateSubKey("Parameters")
+            rkServiceLocation.CreateSubKey("Parameters").Close()
+            rkServiceLocation.Close()
+            rkServices.Close()
+            rkCurrentControlSet.Close()
             rkSystem.Close()
 
             rkSystem = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
@@ -74,12 +77,13 @@
         Catch ex As Exception
             Console.WriteLine("An exception was thrown during service " & _
                               "installation:" & vbLf & ex.ToString())
+            Throw
         End Try
 
     End Sub
 
     Public Overrides Sub Uninstall(ByVal savedState As System.Collections.IDictionary)
-        Dim rkSystem As Microsoft.Win32.RegistryKey
+        Dim rkSystem As Microsoft.Win32.RegistryKey = Nothing
         Dim rkCurrentControlSet As Microsoft.Win32.RegistryKey
         Dim rkServices As Microsoft.Win32.RegistryKey
         Dim rkServiceLocation As Microsoft.Win32.RegistryKey
@@ -89,6 +93,9 @@
             rkServices = rkCurrentControlSet.OpenSubKey("Services")
             rkServiceLocation = rkServices.OpenSubKey(ServiceInstallerUIS.ServiceName, True)
             rkServiceLocation.DeleteSubKeyTree("Parameters")
+            rkServiceLocation.Close()
+            rkServices.Close()
+            rkCurrentControlSet.Close()
             rkSystem.Close()
 
             rkSystem = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
@@ -99,6 +106,7 @@
             Console.WriteLine("Exception encountered while " & _
                               "uninstalling service:" & vbLf & ex.ToString())
         Finally
+            If rkSystem IsNot Nothing Then rkSystem.Close()
             MyBase.Uninstall(savedState)
         End Try
     End Sub
