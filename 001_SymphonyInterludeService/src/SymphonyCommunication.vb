@@ -164,7 +164,7 @@ Public Class SymphonyCommunication
         If TranType.Trim.Equals("COMPLETION") Then TranType = "COMPLETED"
         If TranType.Trim.Equals("CANCELLATION") Then TranType = "CANCELLED"
 
-        sSql = String.Format("SELECT TOP 1000 * FROM TRANS_LOG WITH (NOLOCK) WHERE TRAN_SERVICE='{0}' AND TRAN_SITE='{1}' AND TRAN_TYPE='{2}' ORDER BY TRAN_QUEUED", SqlText(SyncType), SqlText(site), SqlText(TranType))
+        sSql = String.Format("SELECT TOP 1000 * FROM TRANS_LOG WITH (NOLOCK) WHERE TRAN_SERVICE='{0}' AND TRAN_SITE='{1}' AND TRAN_TYPE='{2}' AND TRAN_OWNER='{3}' ORDER BY TRAN_QUEUED", SqlText(SyncType), SqlText(site), SqlText(TranType), SqlText(tranowner))
         oDS = SupportFunctions.ExecuteQuery(mvarConString, sSql)
 
         If Not oDS Is Nothing Then
@@ -285,6 +285,7 @@ Public Class SymphonyCommunication
             oDS = SupportFunctions.ExecuteQuery(mvarConString, sSql.ToString)
             sJobNumber = CStr(oDS.Tables(0).Rows(0)("JOB_NO"))
         Catch ex As Exception
+            mvarError = ex.Message
             sJobNumber = ""
         End Try
 
