@@ -264,9 +264,21 @@ Namespace Common
 
         Shared Function GetResourceIcon(ByVal ico As String) As Drawing.Icon
             ' An unknown name gives a Nothing stream here, and FromStream then throws.
-            Dim bmp As Bitmap = CType(Bitmap.FromStream(GetResourceStream(ico)), Bitmap)
-            Return Icon.FromHandle(bmp.GetHicon())
+            Using s As Stream = GetResourceStream(ico)
+                Using bmp As Bitmap = CType(Bitmap.FromStream(s), Bitmap)
+                    Dim hIcon As IntPtr = bmp.GetHicon()
+                    Try
+                        Using tmp As Icon = Icon.FromHandle(hIcon)
+                            Return CType(tmp.Clone(), Icon)
+                        End Using
+                    Finally
+                        DestroyIcon(hIcon)
+                    End Try
+                End Using
+            End Using
         End Function
+
+        Private Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As Boolean
 
     End Class
 End Namespace
