@@ -93,6 +93,8 @@ Public Class FormArchiveAddEdit
     ' Started only after the row values are copied into the controls.
     DirtyChecker1.Start()
     DirtyChecker2.Start()
+
+    MyBase.OnLoad(e)
   End Sub
 
   Private Sub ButtonTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTest.Click
@@ -118,6 +120,7 @@ Public Class FormArchiveAddEdit
   End Sub
 
   Protected Overrides Sub OnClosing(ByVal e As System.ComponentModel.CancelEventArgs)
+    MyBase.OnClosing(e)
     DirtyChecker1.Cancel()
     DirtyChecker2.Cancel()
   End Sub
