@@ -62,6 +62,7 @@ Public Class FormFAAddEdit
 
 #Region "Form events"
     Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+        MyBase.OnLoad(e)
         Text = "Add file aging path"
 
         DirtyChecker1.Start()
@@ -70,6 +71,7 @@ Public Class FormFAAddEdit
 
     End Sub
     Protected Overrides Sub OnClosing(ByVal e As System.ComponentModel.CancelEventArgs)
+        MyBase.OnClosing(e)
         DirtyChecker1.Cancel()
         DirtyChecker2.Cancel()
 
