@@ -189,9 +189,12 @@ Public Class FormHB
         DataGridSites.DataSource = mvarSites
         SetupGrid(DataGridSites, mvarSites)
 
+        MyBase.OnLoad(e)
+
     End Sub
 
     Protected Overrides Sub OnClosing(ByVal e As CancelEventArgs)
+        MyBase.OnClosing(e)
         DirtyChecker1.Cancel()
         DirtyChecker2.Cancel()
     End Sub
@@ -285,7 +288,7 @@ Public Class FormHB
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
         If mvarSites.Rows.Count > 0 Then
             If DataGridSites.CurrentRowIndex >= 0 Then
-                mvarSites.Rows(DataGridSites.CurrentRowIndex).Delete()
+                mvarSites.DefaultView(DataGridSites.CurrentRowIndex).Row.Delete()
                 ' AcceptChanges removes the deleted row at once, so the duplicate scan in
                 ' ButtonAdd_Click never reads a row in the Deleted state.
                 mvarSites.AcceptChanges()
