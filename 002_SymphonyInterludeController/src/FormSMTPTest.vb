@@ -34,6 +34,7 @@ Public Class FormSMTPTest
 	End Property
 
 	Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+		MyBase.OnLoad(e)
 		LabelStatus.Text = "Preparing to send"
 		Timer1.Enabled = True
 	End Sub
