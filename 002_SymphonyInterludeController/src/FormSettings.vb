@@ -9,9 +9,11 @@ Public Class FormSettings
 
     Try
       ' The schema is written inline so OnLoad can read the file back with XmlReadMode.ReadSchema.
-      ' A failed write is ignored, and the form still closes with OK.
+      ' A failed write is shown, and the form stays open.
       dsSettings.WriteXml(sfile, XmlWriteMode.WriteSchema)
     Catch ex As Exception
+      MessageBox.Show(ex.Message, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+      Exit Sub
     End Try
 
     Me.DialogResult = Windows.Forms.DialogResult.OK
@@ -117,9 +119,9 @@ Public Class FormSettings
 
       If dsSettings.EmailNotifications.Rows.Count > 0 Then
         If DataGridEmails.CurrentRowIndex >= 0 Then
-          ' The grid's current index is used directly as the table row index, so the grid's view
-          ' must keep the table's row order.
-          Dim r As DataRow = dsSettings.EmailNotifications.Rows(DataGridEmails.CurrentRowIndex)
+          ' The grid's current index is looked up in the table's default view, which the grid
+          ' shows, so any sort order is respected.
+          Dim r As DataRow = dsSettings.EmailNotifications.DefaultView(DataGridEmails.CurrentRowIndex).Row
 
 
           Dim f As New FormEmailAddEdit
@@ -142,7 +144,7 @@ Public Class FormSettings
 
       If dsSettings.IntegrationSiteInfo.Rows.Count > 0 Then
         If DataGridSIS.CurrentRowIndex >= 0 Then
-          Dim r As DataRow = dsSettings.IntegrationSiteInfo.Rows(DataGridSIS.CurrentRowIndex)
+          Dim r As DataRow = dsSettings.IntegrationSiteInfo.DefaultView(DataGridSIS.CurrentRowIndex).Row
 
           Dim f As New FormSISAddEdit
           f.Mode = FormSISAddEdit.EnumModes.Edit
@@ -167,7 +169,7 @@ Public Class FormSettings
 
       If dsSettings.HeartBeat.Rows.Count > 0 Then
         If DataGridHB.CurrentRowIndex >= 0 Then
-          Dim r As DataRow = dsSettings.HeartBeat.Rows(DataGridHB.CurrentRowIndex)
+          Dim r As DataRow = dsSettings.HeartBeat.DefaultView(DataGridHB.CurrentRowIndex).Row
 
           Dim f As New FormHB
           f.Mode = FormHB.EnumModes.Edit
@@ -196,7 +198,7 @@ Public Class FormSettings
 
       If dsSettings.Archives.Rows.Count > 0 Then
         If DataGridArchiving.CurrentRowIndex >= 0 Then
-          Dim r As DataRow = dsSettings.Archives.Rows(DataGridArchiving.CurrentRowIndex)
+          Dim r As DataRow = dsSettings.Archives.DefaultView(DataGridArchiving.CurrentRowIndex).Row
 
           Dim f As New FormArchiveAddEdit
           f.Mode = FormArchiveAddEdit.EnumModes.Edit
@@ -228,7 +230,7 @@ Public Class FormSettings
           If MessageBox.Show("Remove select entry from the list?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             ' Delete followed by AcceptChanges removes the row from the table entirely, so it is
             ' not written on Apply.
-            dsSettings.EmailNotifications.Rows(DataGridEmails.CurrentRowIndex).Delete()
+            dsSettings.EmailNotifications.DefaultView(DataGridEmails.CurrentRowIndex).Row.Delete()
             dsSettings.EmailNotifications.AcceptChanges()
           End If
         End If
@@ -241,7 +243,7 @@ Public Class FormSettings
         If DataGridSIS.CurrentRowIndex >= 0 Then
 
           If MessageBox.Show("Remove select entry from the list?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            dsSettings.IntegrationSiteInfo.Rows(DataGridSIS.CurrentRowIndex).Delete()
+            dsSettings.IntegrationSiteInfo.DefaultView(DataGridSIS.CurrentRowIndex).Row.Delete()
             dsSettings.IntegrationSiteInfo.AcceptChanges()
           End If
 
@@ -255,7 +257,7 @@ Public Class FormSettings
         If DataGridFileLocations.CurrentRowIndex >= 0 Then
 
           If MessageBox.Show("Remove select entry from the list?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            dsSettings.FileAging.Rows(DataGridFileLocations.CurrentRowIndex).Delete()
+            dsSettings.FileAging.DefaultView(DataGridFileLocations.CurrentRowIndex).Row.Delete()
             dsSettings.FileAging.AcceptChanges()
           End If
         End If
@@ -268,7 +270,7 @@ Public Class FormSettings
         If DataGridHB.CurrentRowIndex >= 0 Then
 
           If MessageBox.Show("Remove select entry from the list?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            dsSettings.HeartBeat.Rows(DataGridHB.CurrentRowIndex).Delete()
+            dsSettings.HeartBeat.DefaultView(DataGridHB.CurrentRowIndex).Row.Delete()
             dsSettings.HeartBeat.AcceptChanges()
 
             ' Clears every HeartBeatSites row, not only the sites of the removed entry, so
@@ -288,7 +290,7 @@ Public Class FormSettings
         If DataGridArchiving.CurrentRowIndex >= 0 Then
 
           If MessageBox.Show("Remove select entry from the list?", Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            dsSettings.Archives.Rows(DataGridArchiving.CurrentRowIndex).Delete()
+            dsSettings.Archives.DefaultView(DataGridArchiving.CurrentRowIndex).Row.Delete()
             dsSettings.Archives.AcceptChanges()
           End If
         End If
@@ -338,6 +340,7 @@ Public Class FormSettings
     ' handle, and under Mono the old window then sends mouse moves to the closed form.
     Me.ShowInTaskbar = True
 
+    MyBase.OnLoad(e)
   End Sub
 
   ''' <summary>
