@@ -172,6 +172,7 @@ Public Class FormSyncAddEdit
         Me.DirtyChecker1.Start()
         Me.DirtyChecker2.Start()
 
+        MyBase.OnLoad(e)
     End Sub
 
 
@@ -191,6 +192,8 @@ Public Class FormSyncAddEdit
 
         Select Case Me.ComboBoxMethod.Text.ToUpper
             Case "NQUEUE"
+                Me.LabelOID.Enabled = True
+                Me.TextBoxSiteID.Enabled = True
                 Me.TextBoxServiceURL.Enabled = True
                 Me.TextBoxSAK.Enabled = True
                 Me.TextBoxUID.Enabled = True
@@ -274,8 +277,8 @@ Public Class FormSyncAddEdit
         Dim strCon As String = csb.ConnectionString
         Dim ds As New DisplayStatus.DisplayBox(Application.ProductName, "Retrieving list of available databases...")
         Dim cm As SqlClient.SqlCommand
-        Dim rdr As SqlClient.SqlDataReader
-        Dim cn As SqlClient.SqlConnection
+        Dim rdr As SqlClient.SqlDataReader = Nothing
+        Dim cn As SqlClient.SqlConnection = Nothing
 
 
         Try
@@ -300,9 +303,11 @@ Public Class FormSyncAddEdit
 
         Catch ex As SqlClient.SqlException
             MessageBox.Show(ex.Message, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Stop)
+        Finally
+            If rdr IsNot Nothing Then rdr.Close()
+            If cn IsNot Nothing Then cn.Close()
+            ds.Dispose()
         End Try
-
-        ds.Dispose()
 
     End Sub
 
@@ -310,6 +315,7 @@ Public Class FormSyncAddEdit
     ''' Both checkers are cancelled on every close, including after Save.
     ''' </summary>
     Protected Overrides Sub OnClosing(ByVal e As System.ComponentModel.CancelEventArgs)
+        MyBase.OnClosing(e)
         Me.DirtyChecker1.Cancel()
         Me.DirtyChecker2.Cancel()
     End Sub
