@@ -25,15 +25,21 @@ Public Class PrevInstance
                 Try
                     ' Processes whose main module cannot be read are skipped. The current process
                     ' always matches itself, so only a count above 1 means another copy.
-                    If Proc.MainModule.FileName.ToLower = Process.GetCurrentProcess.MainModule.FileName.ToLower Then
-                        Total += 1
-                        If Total > 1 Then Exit For
-                    End If
+                    Using Current As Process = Process.GetCurrentProcess
+                        If Proc.MainModule.FileName.ToLower = Current.MainModule.FileName.ToLower Then
+                            Total += 1
+                            If Total > 1 Then Exit For
+                        End If
+                    End Using
                 Catch ex As Exception
 
                 End Try
             End If
 
+        Next
+
+        For Each Proc As Process In Processes
+            If Not Proc Is Nothing Then Proc.Dispose()
         Next
 
         Return Total > 1
