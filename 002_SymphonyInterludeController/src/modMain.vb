@@ -51,8 +51,8 @@ Public Module modMain
     Private IconRunning As Icon
 
     ''' <summary>
-    ''' Polls once per second. No SynchronizingObject is set, so Elapsed and GetServiceStatus run on
-    ''' a thread-pool thread.
+    ''' Polls once per second. SynchronizingObject is a control created on the UI thread, so Elapsed
+    ''' and GetServiceStatus run on the UI thread.
     ''' </summary>
     Private Sub SetUpTimer()
         Try
@@ -60,6 +60,7 @@ Public Module modMain
             With mvarTimer
                 .AutoReset = True
                 .Interval = 1000
+                .SynchronizingObject = CreateSyncObject()
                 .Start()
             End With
         Catch ex As Exception
@@ -68,6 +69,12 @@ Public Module modMain
         End Try
         GarbageCollect()
     End Sub
+
+    Private Function CreateSyncObject() As System.ComponentModel.ISynchronizeInvoke
+        Dim sync As New System.Windows.Forms.Control
+        Dim handle As IntPtr = sync.Handle
+        Return sync
+    End Function
 
     ''' <summary>
     ''' The Add order fixes the indexes used through MenuItemsEnum; reordering items here needs the
