@@ -491,6 +491,7 @@ Public Class FormSISAddEdit
         DirtyChecker1.Start()
         DirtyChecker2.Start()
 
+        MyBase.OnLoad(e)
     End Sub
 
     ''' <summary>
@@ -537,6 +538,7 @@ Public Class FormSISAddEdit
     ''' Runs on every close path, including Save and Cancel.
     ''' </summary>
     Protected Overrides Sub OnClosing(ByVal e As CancelEventArgs)
+        MyBase.OnClosing(e)
         DirtyChecker1.Cancel()
         DirtyChecker2.Cancel()
 
