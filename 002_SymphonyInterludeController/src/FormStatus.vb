@@ -3,6 +3,7 @@ Public Class FormStatus
 
 
 	Protected Overrides Sub OnLoad(ByVal e As System.EventArgs)
+		MyBase.OnLoad(e)
 	End Sub
 
 	Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
