@@ -98,6 +98,8 @@ Public Class FormEmailAddEdit
     End If
 
     DirtyChecker1.Start()
+
+    MyBase.OnLoad(e)
   End Sub
 
   Private Sub ButtonTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTest.Click
@@ -119,6 +121,7 @@ Public Class FormEmailAddEdit
   End Sub
 
   Protected Overrides Sub OnClosing(ByVal e As System.ComponentModel.CancelEventArgs)
+    MyBase.OnClosing(e)
     DirtyChecker1.Cancel()
   End Sub
 #End Region
