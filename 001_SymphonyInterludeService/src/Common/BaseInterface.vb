@@ -41,7 +41,7 @@ Public Class BaseInterface
             Return mvarHostURL
         End Get
         Set(ByVal value As String)
-            mvarHostURL = value
+            mvarHostURL = value.Trim
         End Set
     End Property
 
