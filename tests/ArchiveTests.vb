@@ -20,4 +20,19 @@ Public Class ArchiveTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A URL typed without its scheme fails in the proxy with an exception that is no web service
+    ''' error: the job reports it and runs on, and the service stays up.
+    ''' </summary>
+    <Test>
+    Public Sub AnUnexpectedErrorIsReportedAndTheJobRunsOn()
+        Using svc As New ServiceHost
+            svc.Settings.Archives.AddArchivesRow(60, "localhost:8090", StandIn.SAK)
+            svc.Start()
+            svc.WaitFor("ARCHIVE JOB WAITING TO RUN AGAIN")
+            StringAssert.Contains("ARCHIVE JOB", svc.WaitFor("EXCEPTION"))
+            Assert.IsFalse(svc.HasExited)
+        End Using
+    End Sub
+
 End Class

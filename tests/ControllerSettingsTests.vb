@@ -245,4 +245,30 @@ Public Class ControllerSettingsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A click on a column header sorts the grid's view of the table; Edit and Remove then act on
+    ''' the row the grid shows at its cursor, not on the table's row of that number.
+    ''' </summary>
+    <Test>
+    Public Sub EditAndRemoveActOnTheRowTheSortedGridShows()
+        Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "interlude-" & Guid.NewGuid.ToString("N"))).FullName
+        Using d As New ControllerDialogs, form As New FormSettings
+            PointAt(form, Path.Combine(folder, "Symphony.Interlude.Settings.XML"))
+            form.Show()
+            Dim table As dsSettings.EmailNotificationsDataTable = DirectCast(ControllerDialogs.Find(Of DataGrid)(form, "DataGridEmails").DataSource, dsSettings.EmailNotificationsDataTable)
+            table.AddEmailNotificationsRow(300, "http://west.example.com/", "key", "WEST")
+            table.AddEmailNotificationsRow(300, "http://main.example.com/", "key", "MAIN")
+            table.DefaultView.Sort = "Site"
+            d.Answer(Of FormEmailAddEdit)(Sub(f)
+                                              ControllerDialogs.Find(Of NumericUpDown)(f, "numScanRate").Value = 60
+                                              ControllerDialogs.Click(f, "Button1")
+                                          End Sub)
+            Menu(form, "TabPageNotify", "DataGridEmails", Edit)
+            Assert.AreEqual(60, table.Select("Site = 'MAIN'")(0)("ScanRate"), "the shown row edited")
+            Menu(form, "TabPageNotify", "DataGridEmails", Remove)
+            Assert.AreEqual({"WEST"}, table.Select().Select(Function(r) r("Site")).ToArray)
+        End Using
+        Directory.Delete(folder, True)
+    End Sub
+
 End Class

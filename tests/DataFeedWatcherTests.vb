@@ -1,24 +1,25 @@
-''' <summary>Job 4: a CYVITRA TIMEKEEPER.TXT written into the watched folder is queued and read.</summary>
+''' <summary>Job 4: CYVITRA files written into the watched folder are queued and read.</summary>
 <TestFixture>
 Public Class DataFeedWatcherTests
 
     ''' <summary>
-    ''' Mono 6.8's FileSystemWatcher raises Changed for the file but never wakes WaitForChanged (its
-    ''' inotify back end), and its managed back end (MONO_MANAGED_WATCHER) gives wrong paths, so the
-    ''' watcher thread never starts the file processor here: see README, "Limits under Mono".
+    ''' The watcher looks for a change once an interval (60 seconds): a file written after its first
+    ''' pass, whose file processor found nothing, is read by a new file processor at the next.
     ''' </summary>
-    <Test, Ignore("Mono 6.8: FileSystemWatcher.WaitForChanged never returns (README, Limits under Mono)")>
+    <Test>
     Public Sub TimekeeperFileIsQueuedAndRead()
         Using svc As New ServiceHost
             Dim folder As String = Path.Combine(svc.Folder, "feed")
             Directory.CreateDirectory(folder)
             svc.Settings.ImportFiles.AddImportFilesRow("CYVITRA", "MAIN", "sqlhost", "SYMPHONY", "secret", "interlude", "", "", folder)
             svc.Start()
-            svc.WaitFor("DATAFEED SCANNER WATCHER IS RUNNING")
+            svc.WaitFor("DATAFEED SCANNER FILE PROCESSER IS STOPPED")
             Dim feed As String = Path.Combine(folder, "TIMEKEEPER.TXT")
             File.WriteAllText(feed, "TKID|NAME|RATE" & vbLf & "1001|Jane Doe|250" & vbLf)
-            svc.WaitFor("PROCESSING " & feed)
-            svc.WaitFor("DATAFEED SCANNER FILE PROCESSER IS STOPPED")
+            ' A change seen while the writer still holds the file is not queued; the closed
+            ' file's new time is a change the watcher takes.
+            File.SetLastWriteTime(feed, Now)
+            svc.WaitFor("PROCESSING " & feed, 90)
             Assert.IsFalse(svc.Messages.Any(Function(m) m.Contains("EXCEPTION")), String.Join(vbLf, svc.Messages))
         End Using
     End Sub
