@@ -1,4 +1,4 @@
-''' <summary>Job 2: archive requests are archived by owner and dropped, with start and end events.</summary>
+''' <summary>Archive requests are archived by owner and dropped, with start and end events.</summary>
 <TestFixture>
 Public Class ArchiveTests
 

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports Symphony.Interlude.Controller
 
 ''' <summary>
-''' Jobs 14 and 15: the settings window with its add/edit dialogs, and the dialogs' test buttons,
+''' The settings window with its add/edit dialogs, and the dialogs' test buttons,
 ''' in this process as the tray menu opens them (the dialogs' modal windows answered by
 ''' ControllerDialogs).
 ''' </summary>

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports Symphony.Interlude.Controller
 
 ''' <summary>
-''' Jobs 11, 12, 13 and 16: the tray program. Polling and the status window run through modMain's
+''' The tray program. Polling and the status window run through modMain's
 ''' own members, joined as Main joins them (without its message loop and without showing the icon);
 ''' the menu, one running copy, About and Exit through the controller run as a program.
 ''' </summary>

@@ -1,4 +1,4 @@
-''' <summary>Job 4: CYVITRA files written into the watched folder are queued and read.</summary>
+''' <summary>CYVITRA files written into the watched folder are queued and read.</summary>
 <TestFixture>
 Public Class DataFeedWatcherTests
 

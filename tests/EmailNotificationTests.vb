@@ -1,7 +1,7 @@
 Imports System.Security.Cryptography
 Imports System.Text.RegularExpressions
 
-''' <summary>Job 3: the e-mail transactions of each active site are mailed, logged and dropped.</summary>
+''' <summary>The e-mail transactions of each active site are mailed, logged and dropped.</summary>
 <TestFixture>
 Public Class EmailNotificationTests
 

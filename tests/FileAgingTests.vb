@@ -1,4 +1,4 @@
-''' <summary>Job 5: file aging deletes files older than Retain days, and in sub-folders, with emptied
+''' <summary>File aging deletes files older than Retain days, and in sub-folders, with emptied
 ''' sub-folders, only when Include Subfolders is checked.</summary>
 <TestFixture>
 Public Class FileAgingTests

@@ -1,4 +1,4 @@
-''' <summary>Job 9: each heart beat is logged; a failing server is counted and every fifth failure mailed.</summary>
+''' <summary>Each heart beat is logged; a failing server is counted and every fifth failure mailed.</summary>
 <TestFixture>
 Public Class HeartBeatTests
 

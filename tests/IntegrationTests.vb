@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 6, 7 and 8: BIGHAND inbound and outbound and RENRILIO GCS, each through an integration
+''' BIGHAND inbound and outbound and RENRILIO GCS, each through an integration
 ''' row of the settings file. The first scan runs right after the start (the interval is 60 s).
 ''' </summary>
 <TestFixture>

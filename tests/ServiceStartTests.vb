@@ -1,4 +1,4 @@
-''' <summary>Job 1: the start reads the settings file and reports a missing or incomplete configuration.</summary>
+''' <summary>The start reads the settings file and reports a missing or incomplete configuration.</summary>
 <TestFixture>
 Public Class ServiceStartTests
 
@@ -60,7 +60,7 @@ Public Class ServiceStartTests
         End Using
     End Sub
 
-    ''' <summary>Job 10: a worker's error reaches the event log as an error entry and the UDP listener.</summary>
+    ''' <summary>A worker's error reaches the event log as an error entry and the UDP listener.</summary>
     <Test>
     Public Sub WorkerErrorsReachTheEventLogAndTheListener()
         ' Nothing listens on the stand-in's port until it is started, so the call fails.

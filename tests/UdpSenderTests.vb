@@ -1,6 +1,6 @@
 Imports Symphony.Interlude.Service.Common.UDP
 
-''' <summary>Job 10: status and errors reach the controller as UDP datagrams.</summary>
+''' <summary>Status and errors reach the controller as UDP datagrams.</summary>
 <TestFixture>
 Public Class UdpSenderTests
 
