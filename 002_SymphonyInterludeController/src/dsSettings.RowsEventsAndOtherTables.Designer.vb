@@ -1,5 +1,5 @@
 ' Written to complete the settings data set dsSettings: its generated code is spread over
-' dsSettings.vb, dsSettings.Designer.vb and dsSettings.2.Designer.vb ... dsSettings.5.Designer.vb.
+' dsSettings.vb, dsSettings.Designer.vb and the other dsSettings.*.Designer.vb pieces.
 ' This part holds only the members none of those pieces holds, in the pieces' generated pattern
 ' and with the column types the pieces declare: the RowChangeEventHandler delegates and
 ' RowChangeEvent classes of all ten tables, the ImportFiles and FileAging tables, the rest of

@@ -1,6 +1,6 @@
 ' Written for the missing SymphonyIntegrationService proxy: the client class of the web reference
 ' SymphonyIS (SymphonyIntegrationService.asmx), of which only the item classes (Reference.vb),
-' the completed-event classes (Reference.2.vb), their delegates (Reference.3.vb) and GCS are in
+' the completed-event classes (Reference.CompletedEventArgs.vb), their delegates (Reference.CompletedEventHandlers.vb) and GCS are in
 ' the tree. It holds the synchronous operations the service and the controller call, in the
 ' pattern of the SymphonyWS proxy; return types follow the Result of each CompletedEventArgs.
 Option Strict Off
