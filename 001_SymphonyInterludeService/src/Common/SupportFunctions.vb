@@ -238,12 +238,10 @@ Public Class SupportFunctions
     End Function
 
     Public Shared Function GetResourceIcon(ByVal ico As String) As Drawing.Icon
-        Dim bmp As Bitmap
         ' The named resource must exist, because GetResourceStream returns Nothing when no name
         ' matches.
         Using s As Stream = GetResourceStream(ico)
-            bmp = CType(Bitmap.FromStream(s), Bitmap)
-            Using bmp
+            Using bmp As Bitmap = CType(Bitmap.FromStream(s), Bitmap)
                 Dim hIcon As IntPtr = bmp.GetHicon
                 Try
                     Using tmp As Drawing.Icon = System.Drawing.Icon.FromHandle(hIcon)

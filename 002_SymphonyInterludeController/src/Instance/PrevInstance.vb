@@ -20,23 +20,23 @@ Public Class PrevInstance
             Return False
         End Try
 
-        For Each Proc As Process In Processes
-            If Not Proc Is Nothing Then
-                Try
-                    ' Processes whose main module cannot be read are skipped. The current process
-                    ' always matches itself, so only a count above 1 means another copy.
-                    Using Current As Process = Process.GetCurrentProcess
+        Using Current As Process = Process.GetCurrentProcess
+            For Each Proc As Process In Processes
+                If Not Proc Is Nothing Then
+                    Try
+                        ' Processes whose main module cannot be read are skipped. The current process
+                        ' always matches itself, so only a count above 1 means another copy.
                         If Proc.MainModule.FileName.ToLower = Current.MainModule.FileName.ToLower Then
                             Total += 1
                             If Total > 1 Then Exit For
                         End If
-                    End Using
-                Catch ex As Exception
+                    Catch ex As Exception
 
-                End Try
-            End If
+                    End Try
+                End If
 
-        Next
+            Next
+        End Using
 
         For Each Proc As Process In Processes
             If Not Proc Is Nothing Then Proc.Dispose()
