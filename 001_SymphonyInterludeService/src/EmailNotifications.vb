@@ -96,6 +96,7 @@ Public Class EmailNotifications
                                                             Symphony.LogEvent(mvarSAK, mvarSite, "INTERLUDE", "SYMPHONY.INTERLUDE.SERVICE", String.Format("Sent {0} notice to {1}", drTrans.TransactionType, drReset.Email.ToString), 0)
                                                         Else
                                                             Symphony.LogEvent(mvarSAK, mvarSite, "INTERLUDE", "SYMPHONY.INTERLUDE.SERVICE", String.Format("Unable to sent {0} notice to {1}", drTrans.TransactionType, drReset.Email.ToString), 0)
+                                                            bValidEvent = False
                                                         End If
                                                         sendmail.Dispose()
                                                     End If
@@ -139,6 +140,7 @@ Public Class EmailNotifications
                                                             Symphony.LogEvent(mvarSAK, mvarSite, "INTERLUDE", "SYMPHONY.INTERLUDE.SERVICE", String.Format("Sent {0} notice to {1} for job # {2}", drTrans.TransactionType, drNotice("DESTINATION").ToString, drNotice("JOB_NO").ToString), 0)
                                                         Else
                                                             Symphony.LogEvent(mvarSAK, mvarSite, "INTERLUDE", "SYMPHONY.INTERLUDE.SERVICE", String.Format("Unable to send {0} notice to {1} for job # {2}", drTrans.TransactionType, drNotice("DESTINATION").ToString, drNotice("JOB_NO").ToString), 0)
+                                                            bValidEvent = False
                                                         End If
                                                         mail.Dispose()
                                                     Next

@@ -13,6 +13,8 @@ Public Class ServiceHost
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "interlude-" & Guid.NewGuid.ToString("N"))
     Public ReadOnly Settings As New dsSettings
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>Environment variables the service starts with, besides the test's own.</summary>
+    Public ReadOnly Variables As New Dictionary(Of String, String)
     Private udp As UdpClient
     Private proc As Process
 
@@ -45,6 +47,9 @@ Public Class ServiceHost
         psi.RedirectStandardError = True
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
         psi.EnvironmentVariables("MONO_EVENTLOG_TYPE") = "local:" & EventLogFolder
+        For Each v As KeyValuePair(Of String, String) In Variables
+            psi.EnvironmentVariables(v.Key) = v.Value
+        Next
         proc = Process.Start(psi)
         proc.BeginOutputReadLine()
         proc.BeginErrorReadLine()

@@ -9,18 +9,19 @@ Public Class SmtpServer
     Private ReadOnly proc As Process
 
     Public Sub New()
-        ' aiosmtpd writes each line of its EHLO reply on its own, while the client reads a reply's
-        ' code and then the rest of it in one read, as from servers that send a reply at once; this
-        ' handler has the reply sent in one write.
+        ' The last line of the multi-line EHLO reply comes a moment after the others, as from a
+        ' server whose reply arrives in pieces.
         Dim script As String = String.Join(vbLf,
-            "import sys",
+            "import sys, asyncio",
             "from aiosmtpd.handlers import Mailbox",
             "from aiosmtpd.main import main",
-            "class OneWrite(Mailbox):",
+            "class Pieces(Mailbox):",
             "    async def handle_EHLO(self, server, session, envelope, hostname, responses):",
             "        session.host_name = hostname",
-            "        return ['\r\n'.join(responses)]",
-            "main(['-n', '-l', '127.0.0.1:25', '-c', '__main__.OneWrite', sys.argv[1]])")
+            "        for r in responses[:-1]: await server.push(r)",
+            "        await asyncio.sleep(0.3)",
+            "        return responses[-1:]",
+            "main(['-n', '-l', '127.0.0.1:25', '-c', '__main__.Pieces', sys.argv[1]])")
         Dim psi As New ProcessStartInfo("/usr/bin/python3", String.Format("-c ""{0}"" ""{1}""", script, Maildir))
         psi.UseShellExecute = False
         proc = Process.Start(psi)

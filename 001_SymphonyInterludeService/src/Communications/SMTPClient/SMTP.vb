@@ -155,9 +155,11 @@ Namespace Communications.SMTPClient
         Private mvarsData As String     'local copy
         Private mvarbExit As Boolean    'local copy
         Private mvarnetworkStream As NetworkStream    'local copy
-        Private mvartcpClient As New TcpClient  'local copy
+        Private mvartcpClient As TcpClient  'local copy
         Private mvarnetworkData() As Byte   'local copy
         Private mvarsTo As String   'local copy
+        Private mvarsRcpt() As String   'the addresses in mvarsTo
+        Private mvariRcpt As Integer    'the next address to send RCPT TO for
         Private mvarsFrom As String     'local copy
         Private mvarsFromAlias As String    'local copy
         Private mvarsSubject As String  'local copy
@@ -393,8 +395,10 @@ Namespace Communications.SMTPClient
                     Select Case mvariLastCMD
 
                         Case SMTPReplyCodes.mrActionOkay
-                            Send("RCPT TO:" & ValidateEMail(mvarsTo) & vbCr & vbLf)
-                            mvarmailState = MailCommands.mcDATA
+                            ' One RCPT TO per address; the reply to the last one goes on to DATA.
+                            Send("RCPT TO:" & ValidateEMail(mvarsRcpt(mvariRcpt).Trim) & vbCr & vbLf)
+                            mvariRcpt += 1
+                            If mvariRcpt = mvarsRcpt.Length Then mvarmailState = MailCommands.mcDATA
                             'Start Time
                             dbStartTime = Now
 
@@ -430,7 +434,7 @@ Namespace Communications.SMTPClient
                             Else
                                 'Minimum RFC822 compliant message (nothing fancy)
                                 mvarsMessageData = "From: " & mvarsFromAlias & vbCr & vbLf & _
-                                "Date: " & Format(Now.ToUniversalTime, "ddd, dd MMM yyyy HH:mm:ss") & " +0000" & vbCr & vbLf & _
+                                "Date: " & Now.ToUniversalTime.ToString("ddd, dd MMM yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & " +0000" & vbCr & vbLf & _
                                 "To: " & mvarsTo & vbCr & vbLf & _
                                 "Subject: " & mvarsSubject & vbCr & vbLf & vbCr & vbLf & _
                                 mvarsBody & vbCr & vbLf & vbCr & vbLf & _
@@ -475,19 +479,26 @@ Namespace Communications.SMTPClient
 
         ''' <summary>
         ''' Decodes the buffer BeginRead filled, which is the reply code followed by zero bytes. It
-        ''' then reads up to ReceiveBufferSize more bytes into a scratch array and drops them.
-        ''' Errors are swallowed and the decoded text is still returned.
+        ''' then reads and drops the rest of the reply, up to the line whose code is followed by a
+        ''' space, as a multi-line reply may come in several pieces. Errors are swallowed and the
+        ''' decoded text is still returned.
         ''' </summary>
         Private Function GetData() As String
 
             Dim sCode As String = ""
             Dim blah() As Byte
             Dim tcpEx As Exception
+            Dim sReply As String
+            Dim iRead As Integer
 
             Try
                 ReDim blah(mvartcpClient.ReceiveBufferSize)
                 sCode = Encoding.ASCII.GetString(mvarnetworkData)
-                mvarnetworkStream.Read(blah, 0, mvartcpClient.ReceiveBufferSize)
+                sReply = sCode.Substring(0, CHARACTERS_TO_RECEIVE)
+                Do
+                    iRead = mvarnetworkStream.Read(blah, 0, mvartcpClient.ReceiveBufferSize)
+                    sReply &= Encoding.ASCII.GetString(blah, 0, iRead)
+                Loop Until iRead = 0 OrElse (sReply.EndsWith(vbLf, StringComparison.Ordinal) AndAlso Mid(sReply, sReply.TrimEnd(ControlChars.Cr, ControlChars.Lf).LastIndexOf(ControlChars.Lf) + 5, 1) <> "-")
 
             Catch tcpEx
             End Try
@@ -511,7 +522,7 @@ Namespace Communications.SMTPClient
             Dim oSB As New StringBuilder
 
             oSB.Append("From: " & mvarsFromAlias & vbCr & vbLf)
-            oSB.Append("Date: " & Format(Now.ToUniversalTime, "ddd, dd MMM yyyy HH:mm:ss") & " +0000" & vbCr & vbLf)
+            oSB.Append("Date: " & Now.ToUniversalTime.ToString("ddd, dd MMM yyyy HH:mm:ss", Globalization.CultureInfo.InvariantCulture) & " +0000" & vbCr & vbLf)
             oSB.Append("To: " & mvarsTo & vbCr & vbLf)
             oSB.Append("Subject: " & mvarsSubject & vbCr & vbLf)
             oSB.Append("MIME-Version: 1.0" & vbCr & vbLf)
@@ -519,7 +530,7 @@ Namespace Communications.SMTPClient
             ' read as a part boundary.
             oSB.Append("Content-Type: multipart/mixed; boundary=" & Chr(34) & "NextMimePart" & Chr(34) & vbCr & vbLf)
             oSB.Append("Content-Transfer-Encoding: 7bit" & vbCr & vbLf)
-            oSB.Append("This message is in MIME format. Since your mail reader does not understand" & vbCr & vbLf & "this format, some or all of this message may not be legible." & vbCr & vbLf)
+            oSB.Append(vbCr & vbLf & "This message is in MIME format. Since your mail reader does not understand" & vbCr & vbLf & "this format, some or all of this message may not be legible." & vbCr & vbLf)
 
             'Main Body
             oSB.Append(vbCr & vbLf & "--NextMimePart" & vbCr & vbLf)
@@ -535,13 +546,13 @@ Namespace Communications.SMTPClient
                 oSB.Append("Content-Type: application/octet-stream; name=" & Chr(34) & sFileName & Chr(34) & vbCr & vbLf)
                 oSB.Append("Content-Transfer-Encoding: base64" & vbCr & vbLf)
                 oSB.Append("Content-Disposition: attachment; filename=" & Chr(34) & sFileName & Chr(34) & vbCr & vbLf & vbCr & vbLf)
-                ' Each attachment becomes a single base64 line with no breaks. Example: 3 bytes
-                ' become 4 characters, and 300 bytes become 400.
-                sBase64Content = Convert.ToBase64String(byContent)
+                ' Each attachment becomes base64 in lines of 76 characters. Example: 3 bytes
+                ' become 4 characters, and 300 bytes become 400 in 6 lines.
+                sBase64Content = Convert.ToBase64String(byContent, Base64FormattingOptions.InsertLineBreaks)
                 oSB.Append(sBase64Content)
             Next
 
-            mvarsMessageData = oSB.ToString() & "--" & vbCr & vbLf & "." & vbCr & vbLf
+            mvarsMessageData = oSB.ToString() & vbCr & vbLf & "--NextMimePart--" & vbCr & vbLf & "." & vbCr & vbLf
 
         End Sub
 #End Region
@@ -596,12 +607,17 @@ Namespace Communications.SMTPClient
             ' build a plain message.
             mvarbMime = False
             mvarbSuccess = False
+            mvarbExit = False
+            mvarmailState = MailCommands.mcCONN
 
             RaiseEvent ResponseReceived(Me, New SMTPArgument("CSMTP::Mail() Starting"))
+            mvartcpClient = New TcpClient
             ' The buffer holds ReceiveBufferSize + 1 bytes, because a VB array bound is the last
             ' index, not the length.
             mvarnetworkData = New Byte(mvartcpClient.ReceiveBufferSize) {}
             mvarsTo = RemoveLineBreaks(p_sTo)
+            mvarsRcpt = mvarsTo.Split(","c)
+            mvariRcpt = 0
 
             If p_sFrom.IndexOf(":"c) >= 0 Then
                 mvarsFrom = RemoveLineBreaks((p_sFrom.Split(":"c))(0))
@@ -613,9 +629,10 @@ Namespace Communications.SMTPClient
 
 
             mvarsSubject = RemoveLineBreaks(p_sSubject)
-            ' A line holding only "." inside DATA would end the message early, so a space is put
-            ' after such a dot. Example: "a" CRLF "." CRLF "b" becomes "a" CRLF ". " CRLF "b".
-            mvarsBody = Replace(p_sBody, vbCrLf & "." & vbCrLf, vbCrLf & ". " & vbCrLf)
+            ' Inside DATA a line starting with "." gets a second dot, which the server takes off
+            ' again, so a lone "." cannot end the message early. Example: "a" CRLF "." CRLF "b"
+            ' becomes "a" CRLF ".." CRLF "b".
+            mvarsBody = Replace(vbCrLf & p_sBody, vbCrLf & ".", vbCrLf & "..").Substring(2)
             mvarHelo = mvarsFrom.Substring(mvarsFrom.IndexOf("@"c) + 1)
 
             If MailServer.Trim().Length = 0 Then
@@ -624,9 +641,9 @@ Namespace Communications.SMTPClient
                 dns.SetDnsServers()
 
                 Dim mxRecords() As MX_Record = Nothing
-                ' Looks up MX records for the text after the first "@" of the recipient. If the
+                ' Looks up MX records for the text after the "@" of the first recipient. If the
                 ' lookup does not return NoError, no connection is tried and Mail returns False.
-                Dim retCode As DnsReplyCode = dns.GetMXRecords(mvarsTo.Substring(mvarsTo.IndexOf("@"c) + 1), mxRecords)
+                Dim retCode As DnsReplyCode = dns.GetMXRecords(mvarsRcpt(0).Substring(mvarsRcpt(0).IndexOf("@"c) + 1).Trim, mxRecords)
 
                 If (retCode = DnsReplyCode.NoError) Then
                     'Lets try and connect to the mail server?
@@ -660,7 +677,9 @@ Namespace Communications.SMTPClient
                                 System.Threading.Thread.Sleep(10)
                             Loop
 
-                            mvarnetworkStream.EndRead(obTimeOut)
+                            ' Without a greeting in time the first read is still pending, and
+                            ' waiting for it to end would never return.
+                            If obTimeOut.IsCompleted Then mvarnetworkStream.EndRead(obTimeOut)
                             mvarnetworkStream.Close()
                             mvartcpClient.Close()
 
@@ -701,7 +720,7 @@ Namespace Communications.SMTPClient
                         System.Threading.Thread.Sleep(10)
                     Loop
 
-                    mvarnetworkStream.EndRead(obTimeOut)
+                    If obTimeOut.IsCompleted Then mvarnetworkStream.EndRead(obTimeOut)
                     mvarnetworkStream.Close()
                     mvartcpClient.Close()
 
@@ -770,8 +789,13 @@ Namespace Communications.SMTPClient
             End If
             mvarbMime = True
             mvarbSuccess = False
+            mvarbExit = False
+            mvarmailState = MailCommands.mcCONN
+            mvartcpClient = New TcpClient
             mvarnetworkData = New Byte(mvartcpClient.ReceiveBufferSize) {}
             mvarsTo = RemoveLineBreaks(p_sTo)
+            mvarsRcpt = mvarsTo.Split(","c)
+            mvariRcpt = 0
 
             If p_sFrom.IndexOf(":"c) >= 0 Then
                 mvarsFrom = RemoveLineBreaks((p_sFrom.Split(":"c))(0))
@@ -781,9 +805,8 @@ Namespace Communications.SMTPClient
                 mvarsFromAlias = RemoveLineBreaks(p_sFrom)
             End If
             mvarsSubject = RemoveLineBreaks(p_sSubject)
-            ' Same guard as the plain-text overload, but the character put after the dot is
-            ' Chr(0).
-            mvarsBody = Replace(p_sBody, vbCrLf & "." & vbCrLf, vbCrLf & "." & Chr(0) & vbCrLf)
+            ' Same dot doubling as the plain-text overload.
+            mvarsBody = Replace(vbCrLf & p_sBody, vbCrLf & ".", vbCrLf & "..").Substring(2)
             mvarHelo = mvarsFrom.Substring(mvarsFrom.IndexOf("@"c) + 1)
             ' The MIME text must be built before connecting, because mcSDAT sends mvarsMessageData
             ' as it stands.
@@ -795,7 +818,7 @@ Namespace Communications.SMTPClient
                 dns.SetDnsServers()
 
                 Dim mxRecords() As MX_Record = Nothing
-                Dim retCode As DnsReplyCode = dns.GetMXRecords(mvarsTo.Substring(mvarsTo.IndexOf("@"c) + 1), mxRecords)
+                Dim retCode As DnsReplyCode = dns.GetMXRecords(mvarsRcpt(0).Substring(mvarsRcpt(0).IndexOf("@"c) + 1).Trim, mxRecords)
 
                 If (retCode = DnsReplyCode.NoError) Then
                     For Each mxRecord As MX_Record In mxRecords
@@ -821,7 +844,7 @@ Namespace Communications.SMTPClient
                                 System.Threading.Thread.Sleep(10)
                             Loop
 
-                            mvarnetworkStream.EndRead(obTimeOut)
+                            If obTimeOut.IsCompleted Then mvarnetworkStream.EndRead(obTimeOut)
                             mvarnetworkStream.Close()
                             mvartcpClient.Close()
 
@@ -860,7 +883,7 @@ Namespace Communications.SMTPClient
                         System.Threading.Thread.Sleep(10)
                     Loop
 
-                    mvarnetworkStream.EndRead(obTimeOut)
+                    If obTimeOut.IsCompleted Then mvarnetworkStream.EndRead(obTimeOut)
                     mvarnetworkStream.Close()
                     mvartcpClient.Close()
 
