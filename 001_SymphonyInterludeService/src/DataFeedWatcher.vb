@@ -155,7 +155,6 @@ Public Class DataFeedWatcher
                         dataTable.Filename = filename
                         ' Timekeeper exports are pipe-delimited.
                         dataTable.BindFile("|")
-                        Stop
                     Case "MATTER.TXT"
                 End Select
         End Select
