@@ -29,18 +29,29 @@ Public Class FileAgingTests
             File.SetLastWriteTime(flatOld, Now.AddDays(-40))
             File.SetLastWriteTime(subOld, Now.AddDays(-40))
             Directory.SetLastWriteTime(flatEmpty, Now.AddDays(-40))
-            svc.Settings.FileAging.AddFileAgingRow(root, 1, True, 30)
-            svc.Settings.FileAging.AddFileAgingRow(flat, 1, False, 30)
-            svc.Start()
-            svc.WaitFor("DELETED FILE " & oldFile)
-            svc.WaitFor("DELETED FOLDER " & oldSub)
-            Assert.IsFalse(File.Exists(oldFile))
-            Assert.IsFalse(Directory.Exists(oldSub))
-            Assert.IsTrue(File.Exists(newFile))
-            ' Sub-folders are scanned before the folder's own files, so they would be gone by now.
-            svc.WaitFor("DELETED FILE " & flatOld)
-            Assert.IsTrue(File.Exists(subOld))
-            Assert.IsTrue(Directory.Exists(flatEmpty))
+            ' An old file the service may not delete (immutable), in a sub-folder scanned first.
+            Dim kept As String = Path.Combine(root, "kept", "old.txt")
+            Directory.CreateDirectory(Path.GetDirectoryName(kept))
+            File.WriteAllText(kept, "old")
+            File.SetLastWriteTime(kept, Now.AddDays(-40))
+            Process.Start("chattr", "+i " & kept).WaitForExit()
+            Try
+                svc.Settings.FileAging.AddFileAgingRow(root, 1, True, 30)
+                svc.Settings.FileAging.AddFileAgingRow(flat, 1, False, 30)
+                svc.Start()
+                svc.WaitFor("DELETED FILE " & oldFile)
+                svc.WaitFor("DELETED FOLDER " & oldSub)
+                Assert.IsFalse(File.Exists(oldFile))
+                Assert.IsFalse(Directory.Exists(oldSub))
+                Assert.IsTrue(File.Exists(newFile))
+                Assert.IsTrue(File.Exists(kept))
+                ' Sub-folders are scanned before the folder's own files, so they would be gone by now.
+                svc.WaitFor("DELETED FILE " & flatOld)
+                Assert.IsTrue(File.Exists(subOld))
+                Assert.IsTrue(Directory.Exists(flatEmpty))
+            Finally
+                Process.Start("chattr", "-i " & kept).WaitForExit()
+            End Try
         End Using
     End Sub
 

@@ -110,7 +110,7 @@ Public Class FileAging
                     CheckFileAge(fld)
                 Next
             End If
-        Catch ex As IO.IOException
+        Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException
             UpdateStatus("File Aging Scanner", ex.Message)
             Exit Sub
         End Try
@@ -137,7 +137,7 @@ Public Class FileAging
                     End If
                 End If
             End If
-        Catch ex As IO.IOException
+        Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException
             UpdateStatus("File Aging Scanner", ex.Message)
             Exit Sub
         End Try
