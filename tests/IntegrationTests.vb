@@ -160,6 +160,23 @@ Public Class IntegrationTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The web service is down at the first scan: the error is reported, and both scans run again
+    ''' at the next interval, once it is up.
+    ''' </summary>
+    <Test>
+    Public Sub ScansOutliveAWebServiceThatIsDown()
+        Using symphony As New StandIn, svc As New ServiceHost
+            AddBigHandRow(svc, symphony)
+            svc.Start()
+            svc.WaitFor("CONNECTION REFUSED", 60)
+            svc.WaitFor("TARGET FOLDER CHECKED", 60)
+            symphony.Start()
+            svc.WaitFor("OUTBOUND JOBS PROCESSED", 120)
+            Assert.AreEqual(0, symphony.Data.Tables("TRANS_LOG").Select("TRAN_SERVICE = 'BIGHAND'").Length)
+        End Using
+    End Sub
+
     <Test>
     Public Sub RenrilioGcsTransactionsUpdateJobAndVendorAndAreDeleted()
         Using symphony As New StandIn, svc As New ServiceHost
@@ -192,6 +209,23 @@ Public Class IntegrationTests
                               tran("TRAN_QUEUED") = "2024-01-05T11:01:00"
                               tran("ATTEMPTS") = "0"
                               ds.Tables("TRANS_LOG").Rows.Add(tran)
+                              ' Queued first, a job whose GCS id is not a number.
+                              ticket = ds.Tables("JOB_TICKETS").NewRow
+                              ticket("RGUID") = "00000000-0000-0000-0000-00000000b006"
+                              ticket("SITE") = "MAIN"
+                              ticket("JOB_NO") = "1006"
+                              ticket("JOB_SUB_NO") = "0"
+                              ticket("JOB_TYPE") = "TRANSLATION"
+                              ticket("STATUS") = "IN PROGRESS"
+                              ticket("GCS_JOB_ID") = "G-503"
+                              ds.Tables("JOB_TICKETS").Rows.Add(ticket)
+                              tran = ds.Tables("TRANS_LOG").NewRow
+                              tran.ItemArray = ds.Tables("TRANS_LOG").Select("ID = '10'")(0).ItemArray
+                              tran("ID") = "11"
+                              tran("TRANID") = "00000000-0000-0000-0000-000000000011"
+                              tran("TRAN_ROW") = "00000000-0000-0000-0000-00000000b006"
+                              tran("TRAN_QUEUED") = "2024-01-05T10:59:00"
+                              ds.Tables("TRANS_LOG").Rows.Add(tran)
                           End Sub)
             symphony.Start()
             ' Site and job type of a RENRILIO row are set by the start.
@@ -212,10 +246,11 @@ Public Class IntegrationTests
             Assert.AreEqual("1003", vendor("VendorJobId"))
             Assert.AreEqual(120.5D, CDec(vendor("CostEstimate")))
             Assert.AreEqual("Translate into French", vendor("VendorNotes"))
-            ' Job 1005: cancelled at GCS, so cancelled in Symphony.
+            ' Job 1005: cancelled at GCS, so cancelled in Symphony, and GCS keeps it cancelled (4).
             Dim cancelled As DataRow = data.Tables("JOB_TICKETS").Select("JOB_NO = '1005'")(0)
             Assert.AreEqual("CANCELLED", cancelled("STATUS"))
             Assert.AreEqual("CC-200", cancelled("COST_CENTER"))
+            Assert.AreEqual("4", data.Tables("GCS_JOBS").Select("JobId = '502'")(0)("JobStatus"))
             Assert.AreEqual(0, data.Tables("TRANS_LOG").Select("TRAN_SERVICE = 'RENRILIO'").Length)
         End Using
     End Sub

@@ -197,22 +197,26 @@ Public Class IntegrationThread
             IsRunning = True
 
             While IsRunning
-                Select Case mvarMethod.Trim.ToUpper
-                    Case "BIGHAND"
-                        If Not (IsPaused) Then
-                            UpdateStatus("integration Scanner", "checking for Outbound jobs")
-                            tranlist = IntWS.GetTransactionList(mvarSAK, mvarSite, "BIGHAND", "OUTBOUND", 0)
+                Try
+                    Select Case mvarMethod.Trim.ToUpper
+                        Case "BIGHAND"
+                            If Not (IsPaused) Then
+                                UpdateStatus("integration Scanner", "checking for Outbound jobs")
+                                tranlist = IntWS.GetTransactionList(mvarSAK, mvarSite, "BIGHAND", "OUTBOUND", 0)
 
-                            If tranlist.Length > 0 Then
-                                For Each currtrans In tranlist
-                                    ProcessBHOutboundJobRequest(currtrans, mvarOutputPath, IntWS)
-                                Next
+                                If tranlist.Length > 0 Then
+                                    For Each currtrans In tranlist
+                                        ProcessBHOutboundJobRequest(currtrans, mvarOutputPath, IntWS)
+                                    Next
+                                End If
+                                UpdateStatus("integration Scanner", "Outbound jobs processed")
                             End If
-                            UpdateStatus("integration Scanner", "Outbound jobs processed")
-                        End If
-                    Case Else
+                        Case Else
 
-                End Select
+                    End Select
+                Catch ex As Exception
+                    RaiseOnError("integration Scanner", ex.ToString)
+                End Try
 
                 localstop = Now
                 localstart = Now.AddSeconds(mvarInterval)
@@ -666,9 +670,10 @@ Public Class IntegrationThread
 
                 If Not (createdsucccess Is Nothing) Then
                     If createdsucccess.Length > 0 Then
+                        ' The XML goes first: left behind, it would be found and ticketed again.
                         Try
-                            System.IO.File.Delete(BHWavDateFile)
                             System.IO.File.Delete(filename)
+                            System.IO.File.Delete(BHWavDateFile)
                             System.IO.File.Delete(mp3file)
                         Catch ex As System.IO.IOException
 
@@ -820,16 +825,16 @@ Public Class IntegrationThread
                     gcsrec = IntWS.GetGCSJobFromSymphony(mvarSAK, trans.TRAN_ROW.ToString)
                     If Not gcsrec Is Nothing Then
 
-                        gcsjobdata = IntWS.SelectGCSJobData(mvarSAK, CInt(gcsrec.JobId))
+                        gcsjobdata = If(IsNumeric(gcsrec.JobId), IntWS.SelectGCSJobData(mvarSAK, CInt(gcsrec.JobId)), Nothing)
                         If Not gcsjobdata Is Nothing Then
 
                             symstatus = GetSymphonyStatus(mapping.MappedStatus, gcsjobdata.JobStatus)
-                            gcsvendorstatus = GetGCSStatus(mapping.MappedStatus, gcsrec.JobStatus.ToUpper)
 
                             'This is to make sure we do not revert a cancelled idjob to something else
                             If symstatus.Trim.ToUpper.Equals("CANCELLED") AndAlso Not symstatus.Trim.ToUpper.Equals(gcsrec.JobStatus.ToUpper) Then
                                 gcsrec.JobStatus = symstatus
                             End If
+                            gcsvendorstatus = GetGCSStatus(mapping.MappedStatus, gcsrec.JobStatus.ToUpper)
 
                             'Update Symphony Information
                             IntWS.UpdateGCSJobInSymphony(mvarSAK, gcsrec.JobStatus, trans.TRAN_ROW.ToString, gcsjobdata.CostCenter, gcsjobdata.CompanyCode, gcsjobdata.ProjectCode)
