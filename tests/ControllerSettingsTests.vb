@@ -162,6 +162,7 @@ Public Class ControllerSettingsTests
             Assert.AreEqual("DICTATION", written.IntegrationSiteInfo(0).Job_Type)
             Assert.AreEqual(0, written.FileAging.Count)
             Assert.AreEqual({"ops@example.com"}, written.HeartBeat.Select(Function(r) r.Emails).ToArray)
+            Assert.AreEqual({symphony.Url}, written.HeartBeatSites.Select(Function(r) r.WSURL).ToArray, "the sites stay for the health check left")
             Assert.AreEqual({600}, written.Archives.Select(Function(r) CInt(r.ScanRate)).ToArray)
 
             ' The service starts from the file the window wrote.

@@ -273,9 +273,8 @@ Public Class FormSettings
             dsSettings.HeartBeat.DefaultView(DataGridHB.CurrentRowIndex).Row.Delete()
             dsSettings.HeartBeat.AcceptChanges()
 
-            ' Clears every HeartBeatSites row, not only the sites of the removed entry, so
-            ' deleting one health check leaves all health checks with no sites.
-            dsSettings.HeartBeatSites.Rows.Clear()
+            ' The sites list is shared by every health check, so it goes with the last one.
+            If dsSettings.HeartBeat.Rows.Count = 0 Then dsSettings.HeartBeatSites.Rows.Clear()
             dsSettings.HeartBeatSites.AcceptChanges()
 
           End If
