@@ -9,8 +9,8 @@ Public Class SmtpServer
     Private ReadOnly proc As Process
 
     Public Sub New()
-        ' The last line of the multi-line EHLO reply comes a moment after the others, and the
-        ' reply to MAIL a moment later again, as from a server whose replies arrive in pieces.
+        ' The last line of the multi-line EHLO reply comes a moment after the others, and each
+        ' reply to MAIL and RCPT a moment later again, as from a server whose replies arrive in pieces.
         Dim script As String = String.Join(vbLf,
             "import sys, asyncio",
             "from aiosmtpd.handlers import Mailbox",
@@ -25,6 +25,11 @@ Public Class SmtpServer
             "        await asyncio.sleep(0.3)",
             "        envelope.mail_from = address",
             "        envelope.mail_options.extend(mail_options)",
+            "        return '250 OK'",
+            "    async def handle_RCPT(self, server, session, envelope, address, rcpt_options):",
+            "        await asyncio.sleep(0.3)",
+            "        envelope.rcpt_tos.append(address)",
+            "        envelope.rcpt_options.extend(rcpt_options)",
             "        return '250 OK'",
             "main(['-n', '-l', '127.0.0.1:25', '-c', '__main__.Pieces', sys.argv[1]])")
         Dim psi As New ProcessStartInfo("/usr/bin/python3", String.Format("-c ""{0}"" ""{1}""", script, Maildir))
